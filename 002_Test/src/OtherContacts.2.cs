@@ -1,0 +1,911 @@
+#pragma warning disable 1591
+
+namespace Test {
+    
+    
+    /// <summary>
+    ///Represents a strongly typed in-memory cache of data.
+    ///</summary>
+    public partial class OtherContacts : global::System.Data.DataSet {
+        private bool ShouldSerializecontacts() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializecontact() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializepreferredcontactmethodcode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializebirthdate() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializegendercode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializefamilystatuscode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotphone() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotfax() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotemail() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotpostalmail() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotbulkemail() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializedonotbulkpostalmail() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializecreatedon() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializecreditonhold() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializecreatedby() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializemodifiedon() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializemodifiedby() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializestatecode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializestatuscode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeownerid() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPaddr1state() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPbusinesstypecode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPEmployeeCode() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPentitytype() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPFarmInvolvement() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPhqstate() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPmainbranch() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPmajoragproduct() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPtaxidtype() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCFPw9certification() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private bool ShouldSerializeCRMOtherContacts() {
+            bool a = default(bool);
+            return a;
+        }
+
+        private void SchemaChanged(object sender, global::System.ComponentModel.CollectionChangeEventArgs e) {
+            if ((e.Action == global::System.ComponentModel.CollectionChangeAction.Remove)) {
+                this.InitVars();
+            }
+        }
+
+        [global::System.Diagnostics.DebuggerStepThrough()]
+        public class contactsDataTable : global::System.Data.DataTable, global::System.Collections.IEnumerable {
+            
+            private global::Test.OtherContacts.contactsRowChangeEventHandler contactsRowDeletingEvent;
+            
+            private global::Test.OtherContacts.contactsRowChangeEventHandler contactsRowDeletedEvent;
+            
+            private global::Test.OtherContacts.contactsRowChangeEventHandler contactsRowChangingEvent;
+            
+            private global::Test.OtherContacts.contactsRowChangeEventHandler contactsRowChangedEvent;
+            
+            private global::System.Data.DataColumn columncontacts_Id;
+            
+            private global::System.Data.DataColumn columnCRMOtherContacts_Id;
+
+            public event contactsRowChangeEventHandler contactsRowChanging {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactsRowChangingEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Combine(this.contactsRowChangingEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactsRowChangingEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Remove(this.contactsRowChangingEvent, value)));
+                }
+            }
+
+            public event contactsRowChangeEventHandler contactsRowDeleted {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactsRowDeletedEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Combine(this.contactsRowDeletedEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactsRowDeletedEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Remove(this.contactsRowDeletedEvent, value)));
+                }
+            }
+
+            public event contactsRowChangeEventHandler contactsRowChanged {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactsRowChangedEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Combine(this.contactsRowChangedEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactsRowChangedEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Remove(this.contactsRowChangedEvent, value)));
+                }
+            }
+
+            public event contactsRowChangeEventHandler contactsRowDeleting {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactsRowDeletingEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Combine(this.contactsRowDeletingEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactsRowDeletingEvent = ((global::Test.OtherContacts.contactsRowChangeEventHandler)(global::System.Delegate.Remove(this.contactsRowDeletingEvent, value)));
+                }
+            }
+
+            internal contactsDataTable() : 
+                    base("contacts") {
+                this.InitClass();
+            }
+
+            internal contactsDataTable(global::System.Data.DataTable table) : 
+                    base(table.TableName) {
+                if ((table.CaseSensitive != table.DataSet.CaseSensitive)) {
+                    this.CaseSensitive = table.CaseSensitive;
+                }
+                if ((global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(table.Locale.ToString(), table.DataSet.Locale.ToString(), false) != 0)) {
+                    this.Locale = table.Locale;
+                }
+                if ((global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(table.Namespace, table.DataSet.Namespace, false) != 0)) {
+                    this.Namespace = table.Namespace;
+                }
+                this.Prefix = table.Prefix;
+                this.MinimumCapacity = table.MinimumCapacity;
+                this.DisplayExpression = table.DisplayExpression;
+            }
+
+            [global::System.ComponentModel.Browsable(false)]
+            public int Count {
+                get {
+                    int a = this.Rows.Count;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn contacts_IdColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columncontacts_Id;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CRMOtherContacts_IdColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCRMOtherContacts_Id;
+                    return a;
+                }
+            }
+
+            public contactsRow this[int index] {
+                get {
+                    contactsRow a = ((contactsRow)(this.Rows[index]));
+                    return a;
+                }
+            }
+
+            public void AddcontactsRow(contactsRow row) {
+                this.Rows.Add(row);
+            }
+
+            public contactsRow AddcontactsRow(CRMOtherContactsRow parentCRMOtherContactsRowByCRMOtherContacts_contacts) {
+                contactsRow a;
+                contactsRow rowcontactsRow = ((contactsRow)(this.NewRow()));
+                object[] columnValuesArray = new object[] {
+                        null,
+                        parentCRMOtherContactsRowByCRMOtherContacts_contacts[0]};
+                rowcontactsRow.ItemArray = columnValuesArray;
+                this.Rows.Add(rowcontactsRow);
+                a = rowcontactsRow;
+                return a;
+            }
+
+            public global::System.Collections.IEnumerator GetEnumerator() {
+                global::System.Collections.IEnumerator a = this.Rows.GetEnumerator();
+                return a;
+            }
+
+            public override global::System.Data.DataTable Clone() {
+                contactsDataTable cln = ((contactsDataTable)(base.Clone()));
+                cln.InitVars();
+                global::System.Data.DataTable a = cln;
+                return a;
+            }
+
+            protected override global::System.Data.DataTable CreateInstance() {
+                global::System.Data.DataTable a = new contactsDataTable();
+                return a;
+            }
+
+            internal void InitVars() {
+                this.columncontacts_Id = base.Columns["contacts_Id"];
+                this.columnCRMOtherContacts_Id = base.Columns["CRMOtherContacts_Id"];
+            }
+
+            private void InitClass() {
+                this.columncontacts_Id = new global::System.Data.DataColumn("contacts_Id", typeof(int), null, global::System.Data.MappingType.Hidden);
+                base.Columns.Add(this.columncontacts_Id);
+                this.columnCRMOtherContacts_Id = new global::System.Data.DataColumn("CRMOtherContacts_Id", typeof(int), null, global::System.Data.MappingType.Hidden);
+                base.Columns.Add(this.columnCRMOtherContacts_Id);
+                this.Constraints.Add(new global::System.Data.UniqueConstraint("Constraint1", new global::System.Data.DataColumn[] {
+                                this.columncontacts_Id}, true));
+                this.columncontacts_Id.AutoIncrement = true;
+                this.columncontacts_Id.AllowDBNull = false;
+                this.columncontacts_Id.Unique = true;
+            }
+
+            public contactsRow NewcontactsRow() {
+                contactsRow a = ((contactsRow)(this.NewRow()));
+                return a;
+            }
+
+            protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
+                global::System.Data.DataRow a = new contactsRow(builder);
+                return a;
+            }
+
+            protected override global::System.Type GetRowType() {
+                global::System.Type a = typeof(contactsRow);
+                return a;
+            }
+
+            protected override void OnRowChanged(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowChanged(e);
+                if ((this.contactsRowChangedEvent != null)) {
+                    this.contactsRowChangedEvent(this, new contactsRowChangeEvent(((contactsRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowChanging(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowChanging(e);
+                if ((this.contactsRowChangingEvent != null)) {
+                    this.contactsRowChangingEvent(this, new contactsRowChangeEvent(((contactsRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowDeleted(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowDeleted(e);
+                if ((this.contactsRowDeletedEvent != null)) {
+                    this.contactsRowDeletedEvent(this, new contactsRowChangeEvent(((contactsRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowDeleting(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowDeleting(e);
+                if ((this.contactsRowDeletingEvent != null)) {
+                    this.contactsRowDeletingEvent(this, new contactsRowChangeEvent(((contactsRow)(e.Row)), e.Action));
+                }
+            }
+
+            public void RemovecontactsRow(contactsRow row) {
+                this.Rows.Remove(row);
+            }
+        }
+        
+        [global::System.Diagnostics.DebuggerStepThrough()]
+        public class contactsRow : global::System.Data.DataRow {
+            
+            private contactsDataTable tablecontacts;
+
+            internal contactsRow(global::System.Data.DataRowBuilder rb) : 
+                    base(rb) {
+                this.tablecontacts = ((contactsDataTable)(this.Table));
+            }
+
+            public CRMOtherContactsRow CRMOtherContactsRow {
+                get {
+                    CRMOtherContactsRow a = ((CRMOtherContactsRow)(this.GetParentRow(this.Table.ParentRelations["CRMOtherContacts_contacts"])));
+                    return a;
+                }
+                set {
+                    this.SetParentRow(value, this.Table.ParentRelations["CRMOtherContacts_contacts"]);
+                }
+            }
+            
+            public contactRow[] GetcontactRows() {
+                contactRow[] a = ((contactRow[])(this.GetChildRows(this.Table.ChildRelations["contacts_contact"])));
+                return a;
+            }
+        }
+        
+        [global::System.Diagnostics.DebuggerStepThrough()]
+        public class contactsRowChangeEvent : global::System.EventArgs {
+            
+            private contactsRow eventRow;
+
+            private global::System.Data.DataRowAction eventAction;
+
+            public contactsRowChangeEvent(contactsRow row, global::System.Data.DataRowAction action) {
+                this.eventRow = row;
+                this.eventAction = action;
+            }
+
+            public contactsRow Row {
+                get {
+                    contactsRow a = this.eventRow;
+                    return a;
+                }
+            }
+
+            public global::System.Data.DataRowAction Action {
+                get {
+                    global::System.Data.DataRowAction a = this.eventAction;
+                    return a;
+                }
+            }
+        }
+        
+        [global::System.Diagnostics.DebuggerStepThrough()]
+        public class contactDataTable : global::System.Data.DataTable, global::System.Collections.IEnumerable {
+            
+            private global::Test.OtherContacts.contactRowChangeEventHandler contactRowChangingEvent;
+            
+            private global::Test.OtherContacts.contactRowChangeEventHandler contactRowChangedEvent;
+            
+            private global::Test.OtherContacts.contactRowChangeEventHandler contactRowDeletingEvent;
+            
+            private global::Test.OtherContacts.contactRowChangeEventHandler contactRowDeletedEvent;
+            
+            private global::System.Data.DataColumn columncontactid;
+            
+            private global::System.Data.DataColumn columnowningbusinessunit;
+            
+            private global::System.Data.DataColumn columnparticipatesinworkflow;
+            
+            private global::System.Data.DataColumn columnfirstname;
+            
+            private global::System.Data.DataColumn columnlastname;
+            
+            private global::System.Data.DataColumn columnfullname;
+            
+            private global::System.Data.DataColumn columnyomifullname;
+            
+            private global::System.Data.DataColumn columndescription;
+            
+            private global::System.Data.DataColumn columntelephone2;
+            
+            private global::System.Data.DataColumn columnaddress1_addressid;
+            
+            private global::System.Data.DataColumn columnaddress1_line1;
+            
+            private global::System.Data.DataColumn columnaddress1_line2;
+            
+            private global::System.Data.DataColumn columnaddress1_city;
+            
+            private global::System.Data.DataColumn columnaddress1_postalcode;
+            
+            private global::System.Data.DataColumn columnaddress2_addressid;
+            
+            private global::System.Data.DataColumn columnCFIAcresowned;
+            
+            private global::System.Data.DataColumn columnCFSCIFnumber;
+            
+            private global::System.Data.DataColumn columnCFSSSN;
+            
+            private global::System.Data.DataColumn columnCFSyearbeganfarm;
+            
+            private global::System.Data.DataColumn columnCFShqcounty;
+            
+            private global::System.Data.DataColumn columncontact_Id;
+            
+            private global::System.Data.DataColumn columncontacts_Id;
+
+            public event contactRowChangeEventHandler contactRowDeleting {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactRowDeletingEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Combine(this.contactRowDeletingEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactRowDeletingEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Remove(this.contactRowDeletingEvent, value)));
+                }
+            }
+
+            public event contactRowChangeEventHandler contactRowDeleted {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactRowDeletedEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Combine(this.contactRowDeletedEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactRowDeletedEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Remove(this.contactRowDeletedEvent, value)));
+                }
+            }
+
+            public event contactRowChangeEventHandler contactRowChanging {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactRowChangingEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Combine(this.contactRowChangingEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactRowChangingEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Remove(this.contactRowChangingEvent, value)));
+                }
+            }
+
+            public event contactRowChangeEventHandler contactRowChanged {
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                add {
+                    this.contactRowChangedEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Combine(this.contactRowChangedEvent, value)));
+                }
+                [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
+                remove {
+                    this.contactRowChangedEvent = ((global::Test.OtherContacts.contactRowChangeEventHandler)(global::System.Delegate.Remove(this.contactRowChangedEvent, value)));
+                }
+            }
+
+            internal contactDataTable() : 
+                    base("contact") {
+                this.InitClass();
+            }
+
+            internal contactDataTable(global::System.Data.DataTable table) : 
+                    base(table.TableName) {
+                if ((table.CaseSensitive != table.DataSet.CaseSensitive)) {
+                    this.CaseSensitive = table.CaseSensitive;
+                }
+                if ((global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(table.Locale.ToString(), table.DataSet.Locale.ToString(), false) != 0)) {
+                    this.Locale = table.Locale;
+                }
+                if ((global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(table.Namespace, table.DataSet.Namespace, false) != 0)) {
+                    this.Namespace = table.Namespace;
+                }
+                this.Prefix = table.Prefix;
+                this.MinimumCapacity = table.MinimumCapacity;
+                this.DisplayExpression = table.DisplayExpression;
+            }
+
+            [global::System.ComponentModel.Browsable(false)]
+            public int Count {
+                get {
+                    int a = this.Rows.Count;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn contactidColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columncontactid;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn owningbusinessunitColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnowningbusinessunit;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn participatesinworkflowColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnparticipatesinworkflow;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn firstnameColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnfirstname;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn lastnameColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnlastname;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn fullnameColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnfullname;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn yomifullnameColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnyomifullname;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn descriptionColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columndescription;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn telephone2Column {
+                get {
+                    global::System.Data.DataColumn a = this.columntelephone2;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address1_addressidColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress1_addressid;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address1_line1Column {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress1_line1;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address1_line2Column {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress1_line2;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address1_cityColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress1_city;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address1_postalcodeColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress1_postalcode;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn address2_addressidColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnaddress2_addressid;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CFIAcresownedColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCFIAcresowned;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CFSCIFnumberColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCFSCIFnumber;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CFSSSNColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCFSSSN;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CFSyearbeganfarmColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCFSyearbeganfarm;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn CFShqcountyColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columnCFShqcounty;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn contact_IdColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columncontact_Id;
+                    return a;
+                }
+            }
+
+            internal global::System.Data.DataColumn contacts_IdColumn {
+                get {
+                    global::System.Data.DataColumn a = this.columncontacts_Id;
+                    return a;
+                }
+            }
+
+            public contactRow this[int index] {
+                get {
+                    contactRow a = ((contactRow)(this.Rows[index]));
+                    return a;
+                }
+            }
+
+            public void AddcontactRow(contactRow row) {
+                this.Rows.Add(row);
+            }
+
+            public contactRow AddcontactRow(string contactid, string owningbusinessunit, string participatesinworkflow, string firstname, string lastname, string fullname, string yomifullname, string description, string telephone2, string address1_addressid, string address1_line1, string address1_line2, string address1_city, string address1_postalcode, string address2_addressid, string CFIAcresowned, string CFSCIFnumber, string CFSSSN, string CFSyearbeganfarm, string CFShqcounty, contactsRow parentcontactsRowBycontacts_contact) {
+                contactRow a;
+                contactRow rowcontactRow = ((contactRow)(this.NewRow()));
+                object[] columnValuesArray = new object[] {
+                        contactid,
+                        owningbusinessunit,
+                        participatesinworkflow,
+                        firstname,
+                        lastname,
+                        fullname,
+                        yomifullname,
+                        description,
+                        telephone2,
+                        address1_addressid,
+                        address1_line1,
+                        address1_line2,
+                        address1_city,
+                        address1_postalcode,
+                        address2_addressid,
+                        CFIAcresowned,
+                        CFSCIFnumber,
+                        CFSSSN,
+                        CFSyearbeganfarm,
+                        CFShqcounty,
+                        null,
+                        parentcontactsRowBycontacts_contact[0]};
+                rowcontactRow.ItemArray = columnValuesArray;
+                this.Rows.Add(rowcontactRow);
+                a = rowcontactRow;
+                return a;
+            }
+
+            public global::System.Collections.IEnumerator GetEnumerator() {
+                global::System.Collections.IEnumerator a = this.Rows.GetEnumerator();
+                return a;
+            }
+
+            public override global::System.Data.DataTable Clone() {
+                contactDataTable cln = ((contactDataTable)(base.Clone()));
+                cln.InitVars();
+                global::System.Data.DataTable a = cln;
+                return a;
+            }
+
+            protected override global::System.Data.DataTable CreateInstance() {
+                global::System.Data.DataTable a = new contactDataTable();
+                return a;
+            }
+
+            internal void InitVars() {
+                this.columncontactid = base.Columns["contactid"];
+                this.columnowningbusinessunit = base.Columns["owningbusinessunit"];
+                this.columnparticipatesinworkflow = base.Columns["participatesinworkflow"];
+                this.columnfirstname = base.Columns["firstname"];
+                this.columnlastname = base.Columns["lastname"];
+                this.columnfullname = base.Columns["fullname"];
+                this.columnyomifullname = base.Columns["yomifullname"];
+                this.columndescription = base.Columns["description"];
+                this.columntelephone2 = base.Columns["telephone2"];
+                this.columnaddress1_addressid = base.Columns["address1_addressid"];
+                this.columnaddress1_line1 = base.Columns["address1_line1"];
+                this.columnaddress1_line2 = base.Columns["address1_line2"];
+                this.columnaddress1_city = base.Columns["address1_city"];
+                this.columnaddress1_postalcode = base.Columns["address1_postalcode"];
+                this.columnaddress2_addressid = base.Columns["address2_addressid"];
+                this.columnCFIAcresowned = base.Columns["CFIAcresowned"];
+                this.columnCFSCIFnumber = base.Columns["CFSCIFnumber"];
+                this.columnCFSSSN = base.Columns["CFSSSN"];
+                this.columnCFSyearbeganfarm = base.Columns["CFSyearbeganfarm"];
+                this.columnCFShqcounty = base.Columns["CFShqcounty"];
+                this.columncontact_Id = base.Columns["contact_Id"];
+                this.columncontacts_Id = base.Columns["contacts_Id"];
+            }
+
+            private void InitClass() {
+                this.columncontactid = new global::System.Data.DataColumn("contactid", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columncontactid);
+                this.columnowningbusinessunit = new global::System.Data.DataColumn("owningbusinessunit", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnowningbusinessunit);
+                this.columnparticipatesinworkflow = new global::System.Data.DataColumn("participatesinworkflow", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnparticipatesinworkflow);
+                this.columnfirstname = new global::System.Data.DataColumn("firstname", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnfirstname);
+                this.columnlastname = new global::System.Data.DataColumn("lastname", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnlastname);
+                this.columnfullname = new global::System.Data.DataColumn("fullname", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnfullname);
+                this.columnyomifullname = new global::System.Data.DataColumn("yomifullname", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnyomifullname);
+                this.columndescription = new global::System.Data.DataColumn("description", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columndescription);
+                this.columntelephone2 = new global::System.Data.DataColumn("telephone2", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columntelephone2);
+                this.columnaddress1_addressid = new global::System.Data.DataColumn("address1_addressid", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress1_addressid);
+                this.columnaddress1_line1 = new global::System.Data.DataColumn("address1_line1", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress1_line1);
+                this.columnaddress1_line2 = new global::System.Data.DataColumn("address1_line2", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress1_line2);
+                this.columnaddress1_city = new global::System.Data.DataColumn("address1_city", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress1_city);
+                this.columnaddress1_postalcode = new global::System.Data.DataColumn("address1_postalcode", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress1_postalcode);
+                this.columnaddress2_addressid = new global::System.Data.DataColumn("address2_addressid", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnaddress2_addressid);
+                this.columnCFIAcresowned = new global::System.Data.DataColumn("CFIAcresowned", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnCFIAcresowned);
+                this.columnCFSCIFnumber = new global::System.Data.DataColumn("CFSCIFnumber", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnCFSCIFnumber);
+                this.columnCFSSSN = new global::System.Data.DataColumn("CFSSSN", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnCFSSSN);
+                this.columnCFSyearbeganfarm = new global::System.Data.DataColumn("CFSyearbeganfarm", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnCFSyearbeganfarm);
+                this.columnCFShqcounty = new global::System.Data.DataColumn("CFShqcounty", typeof(string), null, global::System.Data.MappingType.Element);
+                base.Columns.Add(this.columnCFShqcounty);
+                this.columncontact_Id = new global::System.Data.DataColumn("contact_Id", typeof(int), null, global::System.Data.MappingType.Hidden);
+                base.Columns.Add(this.columncontact_Id);
+                this.columncontacts_Id = new global::System.Data.DataColumn("contacts_Id", typeof(int), null, global::System.Data.MappingType.Hidden);
+                base.Columns.Add(this.columncontacts_Id);
+                this.Constraints.Add(new global::System.Data.UniqueConstraint("Constraint1", new global::System.Data.DataColumn[] {
+                                this.columncontact_Id}, true));
+                this.columncontact_Id.AutoIncrement = true;
+                this.columncontact_Id.AllowDBNull = false;
+                this.columncontact_Id.Unique = true;
+            }
+
+            public contactRow NewcontactRow() {
+                contactRow a = ((contactRow)(this.NewRow()));
+                return a;
+            }
+
+            protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
+                global::System.Data.DataRow a = new contactRow(builder);
+                return a;
+            }
+
+            protected override global::System.Type GetRowType() {
+                global::System.Type a = typeof(contactRow);
+                return a;
+            }
+
+            protected override void OnRowChanged(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowChanged(e);
+                if ((this.contactRowChangedEvent != null)) {
+                    this.contactRowChangedEvent(this, new contactRowChangeEvent(((contactRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowChanging(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowChanging(e);
+                if ((this.contactRowChangingEvent != null)) {
+                    this.contactRowChangingEvent(this, new contactRowChangeEvent(((contactRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowDeleted(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowDeleted(e);
+                if ((this.contactRowDeletedEvent != null)) {
+                    this.contactRowDeletedEvent(this, new contactRowChangeEvent(((contactRow)(e.Row)), e.Action));
+                }
+            }
+
+            protected override void OnRowDeleting(global::System.Data.DataRowChangeEventArgs e) {
+                base.OnRowDeleting(e);
+                if ((this.contactRowDeletingEvent != null)) {
+                    this.contactRowDeletingEvent(this, new contactRowChangeEvent(((contactRow)(e.Row)), e.Action));
+                }
+            }
+
+            public void RemovecontactRow(contactRow row) {
+                this.Rows.Remove(row);
+            }
+        }
+        
+        [global::System.Diagnostics.DebuggerStepThrough()]
+        public partial class contactRow : global::System.Data.DataRow {
+            
+            private contactDataTable tablecontact;
+
+            internal contactRow(global::System.Data.DataRowBuilder rb) : 
+                    base(rb) {
+                this.tablecontact = ((contactDataTable)(this.Table));
+            }
+        }
+    }
+}
+
+#pragma warning restore 1591
