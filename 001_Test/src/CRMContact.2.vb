@@ -75,12 +75,12 @@ Partial Public Class CRMContact
 		MyBase.Tables.Add(Me.tableCFPaddr1state)
 		Me.tableCFPbusinesstypecode = New CFPbusinesstypecodeDataTable()
 		MyBase.Tables.Add(Me.tableCFPbusinesstypecode)
-		Me.tableCFPEmployeeCode = New CFPEmployeeCodeDataTable()
-		MyBase.Tables.Add(Me.tableCFPEmployeeCode)
+		Me.tableZENVILOREmployeeCode = New ZENVILOREmployeeCodeDataTable()
+		MyBase.Tables.Add(Me.tableZENVILOREmployeeCode)
 		Me.tableCFPentitytype = New CFPentitytypeDataTable()
 		MyBase.Tables.Add(Me.tableCFPentitytype)
-		Me.tableCFPFarmInvolvement = New CFPFarmInvolvementDataTable()
-		MyBase.Tables.Add(Me.tableCFPFarmInvolvement)
+		Me.tableZENVILORFarmInvolvement = New ZENVILORFarmInvolvementDataTable()
+		MyBase.Tables.Add(Me.tableZENVILORFarmInvolvement)
 		Me.tableCFPhqstate = New CFPhqstateDataTable()
 		MyBase.Tables.Add(Me.tableCFPhqstate)
 		Me.tableCFPmainbranch = New CFPmainbranchDataTable()
@@ -227,8 +227,8 @@ Partial Public Class CRMContact
 		fkc.DeleteRule = System.Data.Rule.Cascade
 		fkc.UpdateRule = System.Data.Rule.Cascade
 		
-		fkc = New ForeignKeyConstraint("contact_CFPEmployeeCode", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPEmployeeCode.contact_IdColumn})
-		Me.tableCFPEmployeeCode.Constraints.Add(fkc)
+		fkc = New ForeignKeyConstraint("contact_ZENVILOREmployeeCode", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableZENVILOREmployeeCode.contact_IdColumn})
+		Me.tableZENVILOREmployeeCode.Constraints.Add(fkc)
 		fkc.AcceptRejectRule = System.Data.AcceptRejectRule.None
 		fkc.DeleteRule = System.Data.Rule.Cascade
 		fkc.UpdateRule = System.Data.Rule.Cascade
@@ -239,8 +239,8 @@ Partial Public Class CRMContact
 		fkc.DeleteRule = System.Data.Rule.Cascade
 		fkc.UpdateRule = System.Data.Rule.Cascade
 		
-		fkc = New ForeignKeyConstraint("contact_CFPFarmInvolvement", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPFarmInvolvement.contact_IdColumn})
-		Me.tableCFPFarmInvolvement.Constraints.Add(fkc)
+		fkc = New ForeignKeyConstraint("contact_ZENVILORFarmInvolvement", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableZENVILORFarmInvolvement.contact_IdColumn})
+		Me.tableZENVILORFarmInvolvement.Constraints.Add(fkc)
 		fkc.AcceptRejectRule = System.Data.AcceptRejectRule.None
 		fkc.DeleteRule = System.Data.Rule.Cascade
 		fkc.UpdateRule = System.Data.Rule.Cascade
@@ -362,17 +362,17 @@ Partial Public Class CRMContact
 		Me.relationcontact_CFPbusinesstypecode.Nested = true
 		MyBase.Relations.Add(Me.relationcontact_CFPbusinesstypecode)
 		
-		Me.relationcontact_CFPEmployeeCode = New DataRelation("contact_CFPEmployeeCode", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPEmployeeCode.contact_IdColumn}, false)
-		Me.relationcontact_CFPEmployeeCode.Nested = true
-		MyBase.Relations.Add(Me.relationcontact_CFPEmployeeCode)
+		Me.relationcontact_ZENVILOREmployeeCode = New DataRelation("contact_ZENVILOREmployeeCode", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableZENVILOREmployeeCode.contact_IdColumn}, false)
+		Me.relationcontact_ZENVILOREmployeeCode.Nested = true
+		MyBase.Relations.Add(Me.relationcontact_ZENVILOREmployeeCode)
 		
 		Me.relationcontact_CFPentitytype = New DataRelation("contact_CFPentitytype", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPentitytype.contact_IdColumn}, false)
 		Me.relationcontact_CFPentitytype.Nested = true
 		MyBase.Relations.Add(Me.relationcontact_CFPentitytype)
 		
-		Me.relationcontact_CFPFarmInvolvement = New DataRelation("contact_CFPFarmInvolvement", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPFarmInvolvement.contact_IdColumn}, false)
-		Me.relationcontact_CFPFarmInvolvement.Nested = true
-		MyBase.Relations.Add(Me.relationcontact_CFPFarmInvolvement)
+		Me.relationcontact_ZENVILORFarmInvolvement = New DataRelation("contact_ZENVILORFarmInvolvement", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableZENVILORFarmInvolvement.contact_IdColumn}, false)
+		Me.relationcontact_ZENVILORFarmInvolvement.Nested = true
+		MyBase.Relations.Add(Me.relationcontact_ZENVILORFarmInvolvement)
 		
 		Me.relationcontact_CFPhqstate = New DataRelation("contact_CFPhqstate", New DataColumn() {Me.tablecontact.contact_IdColumn}, New DataColumn() {Me.tableCFPhqstate.contact_IdColumn}, false)
 		Me.relationcontact_CFPhqstate.Nested = true

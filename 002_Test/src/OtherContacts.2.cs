@@ -117,7 +117,7 @@ namespace Test {
             return a;
         }
 
-        private bool ShouldSerializeCFPEmployeeCode() {
+        private bool ShouldSerializeZENVILOREmployeeCode() {
             bool a = default(bool);
             return a;
         }
@@ -127,7 +127,7 @@ namespace Test {
             return a;
         }
 
-        private bool ShouldSerializeCFPFarmInvolvement() {
+        private bool ShouldSerializeZENVILORFarmInvolvement() {
             bool a = default(bool);
             return a;
         }
