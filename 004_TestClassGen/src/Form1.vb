@@ -15,7 +15,12 @@ Public Class Form1
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 		Dim emp As New Employee
 		' Elements absent from the XML leave their properties at the empty-string default.
-		emp.LoadXML(Me.txtXML.Text)
+		Try
+			emp.LoadXML(Me.txtXML.Text)
+		Catch ex As XmlException
+			MessageBox.Show(ex.Message)
+			Exit Sub
+		End Try
 		' The two names are joined with no separator.
 		MessageBox.Show(emp.Name_first & emp.LastName)
 		MessageBox.Show(emp.Name)

@@ -48,6 +48,8 @@ Public MustInherit Class BaseObject
 				' flat string.
 				obj = AssignPropertyValue(m_node.Name, m_node.InnerText, obj)
 
+				' Comments, processing instructions and text carry no attributes.
+				If m_node.Attributes Is Nothing Then Continue For
 				attrcount = m_node.Attributes.Count
 				If attrcount > 0 Then
 					For acounter = 0 To attrcount - 1

@@ -24,6 +24,13 @@ Public Class EmployeeTests
 	End Sub
 
 	<Fact>
+	Public Sub CommentsInstructionsAndTextUnderTheRootAreSkipped()
+		Dim emp As New Employee
+		emp.LoadXML("<Employee><!-- c --><?pi x?>text<ID>7</ID></Employee>")
+		Assert.Equal("7", emp.ID)
+	End Sub
+
+	<Fact>
 	Public Sub MalformedXmlThrows()
 		Assert.ThrowsAny(Of System.Xml.XmlException)(Sub() Call New Employee().LoadXML("<Employee><ID>7</Employee>"))
 	End Sub
