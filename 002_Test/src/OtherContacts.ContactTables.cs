@@ -8,158 +8,127 @@ namespace Test {
     ///</summary>
     public partial class OtherContacts : global::System.Data.DataSet {
         private bool ShouldSerializecontacts() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializecontact() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializepreferredcontactmethodcode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializebirthdate() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializegendercode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializefamilystatuscode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotphone() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotfax() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotemail() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotpostalmail() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotbulkemail() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializedonotbulkpostalmail() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializecreatedon() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializecreditonhold() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializecreatedby() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializemodifiedon() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializemodifiedby() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializestatecode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializestatuscode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeownerid() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPaddr1state() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPbusinesstypecode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeZENVILOREmployeeCode() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPentitytype() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeZENVILORFarmInvolvement() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPhqstate() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPmainbranch() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPmajoragproduct() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPtaxidtype() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCFPw9certification() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private bool ShouldSerializeCRMOtherContacts() {
-            bool a = default(bool);
-            return a;
+            return false;
         }
 
         private void SchemaChanged(object sender, global::System.ComponentModel.CollectionChangeEventArgs e) {
@@ -251,29 +220,25 @@ namespace Test {
             [global::System.ComponentModel.Browsable(false)]
             public int Count {
                 get {
-                    int a = this.Rows.Count;
-                    return a;
+                    return this.Rows.Count;
                 }
             }
 
             internal global::System.Data.DataColumn contacts_IdColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columncontacts_Id;
-                    return a;
+                    return this.columncontacts_Id;
                 }
             }
 
             internal global::System.Data.DataColumn CRMOtherContacts_IdColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCRMOtherContacts_Id;
-                    return a;
+                    return this.columnCRMOtherContacts_Id;
                 }
             }
 
             public contactsRow this[int index] {
                 get {
-                    contactsRow a = ((contactsRow)(this.Rows[index]));
-                    return a;
+                    return ((contactsRow)(this.Rows[index]));
                 }
             }
 
@@ -282,32 +247,27 @@ namespace Test {
             }
 
             public contactsRow AddcontactsRow(CRMOtherContactsRow parentCRMOtherContactsRowByCRMOtherContacts_contacts) {
-                contactsRow a;
                 contactsRow rowcontactsRow = ((contactsRow)(this.NewRow()));
                 object[] columnValuesArray = new object[] {
                         null,
                         parentCRMOtherContactsRowByCRMOtherContacts_contacts[0]};
                 rowcontactsRow.ItemArray = columnValuesArray;
                 this.Rows.Add(rowcontactsRow);
-                a = rowcontactsRow;
-                return a;
+                return rowcontactsRow;
             }
 
             public global::System.Collections.IEnumerator GetEnumerator() {
-                global::System.Collections.IEnumerator a = this.Rows.GetEnumerator();
-                return a;
+                return this.Rows.GetEnumerator();
             }
 
             public override global::System.Data.DataTable Clone() {
                 contactsDataTable cln = ((contactsDataTable)(base.Clone()));
                 cln.InitVars();
-                global::System.Data.DataTable a = cln;
-                return a;
+                return cln;
             }
 
             protected override global::System.Data.DataTable CreateInstance() {
-                global::System.Data.DataTable a = new contactsDataTable();
-                return a;
+                return new contactsDataTable();
             }
 
             internal void InitVars() {
@@ -328,18 +288,15 @@ namespace Test {
             }
 
             public contactsRow NewcontactsRow() {
-                contactsRow a = ((contactsRow)(this.NewRow()));
-                return a;
+                return ((contactsRow)(this.NewRow()));
             }
 
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
-                global::System.Data.DataRow a = new contactsRow(builder);
-                return a;
+                return new contactsRow(builder);
             }
 
             protected override global::System.Type GetRowType() {
-                global::System.Type a = typeof(contactsRow);
-                return a;
+                return typeof(contactsRow);
             }
 
             protected override void OnRowChanged(global::System.Data.DataRowChangeEventArgs e) {
@@ -387,8 +344,7 @@ namespace Test {
 
             public CRMOtherContactsRow CRMOtherContactsRow {
                 get {
-                    CRMOtherContactsRow a = ((CRMOtherContactsRow)(this.GetParentRow(this.Table.ParentRelations["CRMOtherContacts_contacts"])));
-                    return a;
+                    return ((CRMOtherContactsRow)(this.GetParentRow(this.Table.ParentRelations["CRMOtherContacts_contacts"])));
                 }
                 set {
                     this.SetParentRow(value, this.Table.ParentRelations["CRMOtherContacts_contacts"]);
@@ -396,8 +352,7 @@ namespace Test {
             }
             
             public contactRow[] GetcontactRows() {
-                contactRow[] a = ((contactRow[])(this.GetChildRows(this.Table.ChildRelations["contacts_contact"])));
-                return a;
+                return ((contactRow[])(this.GetChildRows(this.Table.ChildRelations["contacts_contact"])));
             }
         }
         
@@ -415,15 +370,13 @@ namespace Test {
 
             public contactsRow Row {
                 get {
-                    contactsRow a = this.eventRow;
-                    return a;
+                    return this.eventRow;
                 }
             }
 
             public global::System.Data.DataRowAction Action {
                 get {
-                    global::System.Data.DataRowAction a = this.eventAction;
-                    return a;
+                    return this.eventAction;
                 }
             }
         }
@@ -551,169 +504,145 @@ namespace Test {
             [global::System.ComponentModel.Browsable(false)]
             public int Count {
                 get {
-                    int a = this.Rows.Count;
-                    return a;
+                    return this.Rows.Count;
                 }
             }
 
             internal global::System.Data.DataColumn contactidColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columncontactid;
-                    return a;
+                    return this.columncontactid;
                 }
             }
 
             internal global::System.Data.DataColumn owningbusinessunitColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnowningbusinessunit;
-                    return a;
+                    return this.columnowningbusinessunit;
                 }
             }
 
             internal global::System.Data.DataColumn participatesinworkflowColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnparticipatesinworkflow;
-                    return a;
+                    return this.columnparticipatesinworkflow;
                 }
             }
 
             internal global::System.Data.DataColumn firstnameColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnfirstname;
-                    return a;
+                    return this.columnfirstname;
                 }
             }
 
             internal global::System.Data.DataColumn lastnameColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnlastname;
-                    return a;
+                    return this.columnlastname;
                 }
             }
 
             internal global::System.Data.DataColumn fullnameColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnfullname;
-                    return a;
+                    return this.columnfullname;
                 }
             }
 
             internal global::System.Data.DataColumn yomifullnameColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnyomifullname;
-                    return a;
+                    return this.columnyomifullname;
                 }
             }
 
             internal global::System.Data.DataColumn descriptionColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columndescription;
-                    return a;
+                    return this.columndescription;
                 }
             }
 
             internal global::System.Data.DataColumn telephone2Column {
                 get {
-                    global::System.Data.DataColumn a = this.columntelephone2;
-                    return a;
+                    return this.columntelephone2;
                 }
             }
 
             internal global::System.Data.DataColumn address1_addressidColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress1_addressid;
-                    return a;
+                    return this.columnaddress1_addressid;
                 }
             }
 
             internal global::System.Data.DataColumn address1_line1Column {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress1_line1;
-                    return a;
+                    return this.columnaddress1_line1;
                 }
             }
 
             internal global::System.Data.DataColumn address1_line2Column {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress1_line2;
-                    return a;
+                    return this.columnaddress1_line2;
                 }
             }
 
             internal global::System.Data.DataColumn address1_cityColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress1_city;
-                    return a;
+                    return this.columnaddress1_city;
                 }
             }
 
             internal global::System.Data.DataColumn address1_postalcodeColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress1_postalcode;
-                    return a;
+                    return this.columnaddress1_postalcode;
                 }
             }
 
             internal global::System.Data.DataColumn address2_addressidColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnaddress2_addressid;
-                    return a;
+                    return this.columnaddress2_addressid;
                 }
             }
 
             internal global::System.Data.DataColumn CFIAcresownedColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCFIAcresowned;
-                    return a;
+                    return this.columnCFIAcresowned;
                 }
             }
 
             internal global::System.Data.DataColumn CFSCIFnumberColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCFSCIFnumber;
-                    return a;
+                    return this.columnCFSCIFnumber;
                 }
             }
 
             internal global::System.Data.DataColumn CFSSSNColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCFSSSN;
-                    return a;
+                    return this.columnCFSSSN;
                 }
             }
 
             internal global::System.Data.DataColumn CFSyearbeganfarmColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCFSyearbeganfarm;
-                    return a;
+                    return this.columnCFSyearbeganfarm;
                 }
             }
 
             internal global::System.Data.DataColumn CFShqcountyColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columnCFShqcounty;
-                    return a;
+                    return this.columnCFShqcounty;
                 }
             }
 
             internal global::System.Data.DataColumn contact_IdColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columncontact_Id;
-                    return a;
+                    return this.columncontact_Id;
                 }
             }
 
             internal global::System.Data.DataColumn contacts_IdColumn {
                 get {
-                    global::System.Data.DataColumn a = this.columncontacts_Id;
-                    return a;
+                    return this.columncontacts_Id;
                 }
             }
 
             public contactRow this[int index] {
                 get {
-                    contactRow a = ((contactRow)(this.Rows[index]));
-                    return a;
+                    return ((contactRow)(this.Rows[index]));
                 }
             }
 
@@ -722,7 +651,6 @@ namespace Test {
             }
 
             public contactRow AddcontactRow(string contactid, string owningbusinessunit, string participatesinworkflow, string firstname, string lastname, string fullname, string yomifullname, string description, string telephone2, string address1_addressid, string address1_line1, string address1_line2, string address1_city, string address1_postalcode, string address2_addressid, string CFIAcresowned, string CFSCIFnumber, string CFSSSN, string CFSyearbeganfarm, string CFShqcounty, contactsRow parentcontactsRowBycontacts_contact) {
-                contactRow a;
                 contactRow rowcontactRow = ((contactRow)(this.NewRow()));
                 object[] columnValuesArray = new object[] {
                         contactid,
@@ -749,25 +677,21 @@ namespace Test {
                         parentcontactsRowBycontacts_contact[0]};
                 rowcontactRow.ItemArray = columnValuesArray;
                 this.Rows.Add(rowcontactRow);
-                a = rowcontactRow;
-                return a;
+                return rowcontactRow;
             }
 
             public global::System.Collections.IEnumerator GetEnumerator() {
-                global::System.Collections.IEnumerator a = this.Rows.GetEnumerator();
-                return a;
+                return this.Rows.GetEnumerator();
             }
 
             public override global::System.Data.DataTable Clone() {
                 contactDataTable cln = ((contactDataTable)(base.Clone()));
                 cln.InitVars();
-                global::System.Data.DataTable a = cln;
-                return a;
+                return cln;
             }
 
             protected override global::System.Data.DataTable CreateInstance() {
-                global::System.Data.DataTable a = new contactDataTable();
-                return a;
+                return new contactDataTable();
             }
 
             internal void InitVars() {
@@ -848,18 +772,15 @@ namespace Test {
             }
 
             public contactRow NewcontactRow() {
-                contactRow a = ((contactRow)(this.NewRow()));
-                return a;
+                return ((contactRow)(this.NewRow()));
             }
 
             protected override global::System.Data.DataRow NewRowFromBuilder(global::System.Data.DataRowBuilder builder) {
-                global::System.Data.DataRow a = new contactRow(builder);
-                return a;
+                return new contactRow(builder);
             }
 
             protected override global::System.Type GetRowType() {
-                global::System.Type a = typeof(contactRow);
-                return a;
+                return typeof(contactRow);
             }
 
             protected override void OnRowChanged(global::System.Data.DataRowChangeEventArgs e) {

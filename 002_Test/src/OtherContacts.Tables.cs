@@ -499,15 +499,13 @@ namespace Test {
 
             public contactRow Row {
                 get {
-                    contactRow a = this.eventRow;
-                    return a;
+                    return this.eventRow;
                 }
             }
 
             public global::System.Data.DataRowAction Action {
                 get {
-                    global::System.Data.DataRowAction a = this.eventAction;
-                    return a;
+                    return this.eventAction;
                 }
             }
         }
